@@ -248,6 +248,7 @@ Partial Class Form1
         '
         'Output
         '
+        Me.Output.AllowUserToAddRows = False
         Me.Output.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Output.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.WSEL, Me.Disch})
         Me.Output.Location = New System.Drawing.Point(432, 64)
