@@ -85,18 +85,17 @@ Public Class Form1
 
     Private Function Q_ENG(ByVal STA1ST As Double, ByVal ELEV1ST As Double, ByVal STA2ND As Double, ByVal ELEV2ND As Double, ByVal ENGEL As Double)
         'calculate the discharge over each subsection using ENGLISH units
-        Dim SLOPE, ENGEL1, Q As Double
+        Dim SLOPE, Q As Double
         If ELEV1ST = ELEV2ND Then
             ' A flat segment has one depth throughout, so Q = C*width*depth^1.5. Example: C=3,
             ' width 10, depth 1 gives 30.
             Q = CType(C.Text, Double) * (STA2ND - STA1ST) * (ENGEL - ELEV1ST) ^ 1.5
         Else
             SLOPE = (ELEV2ND - ELEV1ST) / (STA2ND - STA1ST)
-            ENGEL1 = (ENGEL - ELEV1ST) + SLOPE * STA1ST
             ' Integral of C*(WSEL - z)^1.5 over a linear crest: the two bracket terms are
             ' depth^2.5 at each end. Example: C=3, stations 0-10, elevations 0-1, WSEL 2 gives
             ' 3/0.25*(5.657-1) = 55.9.
-            Q = CType(C.Text, Double) / (2.5 * SLOPE) * ((ENGEL1 - SLOPE * STA1ST) ^ (2.5) - (ENGEL1 - SLOPE * STA2ND) ^ (2.5))
+            Q = CType(C.Text, Double) / (2.5 * SLOPE) * ((ENGEL - ELEV1ST) ^ (2.5) - (ENGEL - ELEV2ND) ^ (2.5))
         End If
         Return Q
     End Function
