@@ -155,7 +155,7 @@ Public Class Form1
         Dim currentRowIndex As Integer = dgv.SelectedCells(0).RowIndex
         Dim currentColumnIndex As Integer = dgv.SelectedCells(0).ColumnIndex
         ' Grows the grid so the pasted block fits below the selected cell.
-        If dgv.Rows.Count < (currentRowIndex + RowSplitter.Length) Then
+        If dgv.Rows.Count <= (currentRowIndex + RowSplitter.Length) Then
             dgv.Rows.Add(currentRowIndex + RowSplitter.Length - dgv.Rows.Count + 1)
         End If
         For RowCount As Integer = 0 To RowSplitter.Length - 1
@@ -173,6 +173,11 @@ Public Class Form1
         If Control.ModifierKeys = Keys.Control And e.KeyCode = Keys.V Then
             pastefromclipboardtodatagridview(Input)
         End If
+    End Sub
+
+    Private Sub Input_CellBeginEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles Input.CellBeginEdit
+        ' Ctrl+V is for Input_KeyUp's paste, not for the cell's editor.
+        If Control.ModifierKeys = Keys.Control Then e.Cancel = True
     End Sub
 
 End Class
