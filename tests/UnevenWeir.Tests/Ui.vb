@@ -53,8 +53,10 @@ Friend Module Ui
     End Function
 
     ' Presses Ctrl+V on the form's window through the X server, holding Ctrl as a person does.
+    ' The events pumped first take the windows of forms already disposed off the screen.
     Friend Sub PressCtrlV(form As Form)
-        Dim keys = Process.Start("xdotool", "search --name """ & form.Text & """ windowfocus --sync keydown ctrl sleep 0.3 key v sleep 0.3 keyup ctrl")
+        Application.DoEvents()
+        Dim keys = Process.Start("xdotool", "search --onlyvisible --name """ & form.Text & """ windowfocus --sync keydown ctrl sleep 0.3 key v sleep 0.3 keyup ctrl")
         Dim settled = DateTime.Now.AddSeconds(10)
         While DateTime.Now < settled
             Application.DoEvents()
