@@ -150,7 +150,7 @@ Public Class Form1
         Dim NewLine() As Char = {Microsoft.VisualBasic.ControlChars.CrLf, Microsoft.VisualBasic.ControlChars.Lf}
         Dim Tab() As Char = {Microsoft.VisualBasic.ControlChars.Tab}
         Dim cbdata = Clipboard.GetDataObject
-        Dim RowSplitter() As String = CStr(cbdata.GetData(DataFormats.Text)).Split(NewLine, System.StringSplitOptions.RemoveEmptyEntries)
+        Dim RowSplitter() As String = CStr(If(cbdata?.GetData(DataFormats.Text), "")).Split(NewLine, System.StringSplitOptions.RemoveEmptyEntries)
         Dim ColumnSplitter() As String
         Dim currentRowIndex As Integer = dgv.SelectedCells(0).RowIndex
         Dim currentColumnIndex As Integer = dgv.SelectedCells(0).ColumnIndex
