@@ -9,13 +9,10 @@ Public Class Form1
         saveFileDialog1.FilterIndex = 2
         saveFileDialog1.RestoreDirectory = True
 
-        Dim HeadW, HeadL As Double
         Dim nRow, nRow2 As Integer
         Dim Head As Integer
-        HeadW = HENGEL.Text
-        HeadL = LENGEL.Text
-        ' Must match the row count set in Button1_Click, or this loop reads past the Output rows.
-        Head = (HeadW - HeadL) / S.Text
+        ' The last row that Calculate filled in: none before it, and the same ones after a box changes.
+        Head = Output.RowCount - 1
 
         If saveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim fileStream1 As Stream = saveFileDialog1.OpenFile()

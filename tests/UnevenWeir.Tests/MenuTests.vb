@@ -3,11 +3,14 @@ Imports System.Reflection
 
 Public Class MenuTests
 
-    <Fact>
-    Public Sub SaveWritesInputsAndRatingCurve()
+    ' Saved after Calculate, and before it: then there is no rating curve yet to write.
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub SaveWritesInputsAndRatingCurve(calculate As Boolean)
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         Using form = NewForm1("3", "3", "6", "0.5", CalculateTests.Profile)
-            Find(Of Button)(form, "Calc").PerformClick()
+            If calculate Then Find(Of Button)(form, "Calc").PerformClick()
             Assert.True(WithDialog(form, Sub() ClickMenu(form, "SaveToolStripMenuItem"),
                                    Sub(dialog)
                                        dialog.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
@@ -21,7 +24,7 @@ Public Class MenuTests
         Assert.StartsWith("Date: ", lines(1))
         Assert.Equal({rule, "Weir Coefficient =  3", rule, "Stations and Elevations", "0  5", "10  3", "20  4", "30  6", rule,
                       "Starting Water Surface Elevation =  3", "Maximum Water Surface Elevation =  6", "Step Size =  0.5", rule,
-                      "Elevations and Discharges"}.Concat(CalculateTests.RatingCurve), lines.Skip(2))
+                      "Elevations and Discharges"}.Concat(If(calculate, CalculateTests.RatingCurve, {})), lines.Skip(2))
     End Sub
 
     <Fact>
