@@ -44,7 +44,7 @@ Public Class Form1
 
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calc.Click
+    Private Sub Calc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calc.Click
         Dim nRow, nR, i, nCount3 As Integer
         Dim HeadW, HeadL, WSEL, Q As Double
 
