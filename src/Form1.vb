@@ -45,7 +45,7 @@ Public Class Form1
 
 
     Private Sub Calc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calc.Click
-        Dim nRow, nR, i, nCount3 As Integer
+        Dim nRow, nR, i, nSteps As Integer
         Dim HeadW, HeadL, WSEL, Q As Double
 
         '1. check inputs are in order
@@ -61,10 +61,10 @@ Public Class Form1
         HeadL = LENGEL.Text
         ' Rows are (max - start)/step, converted to Integer by rounding. Example: 10 to 12 by 0.5
         ' gives 4 steps and 5 rows.
-        nCount3 = (HeadW - HeadL) / S.Text
-        Output.RowCount = nCount3 + 1
+        nSteps = (HeadW - HeadL) / S.Text
+        Output.RowCount = nSteps + 1
 
-        For nR = 0 To nCount3
+        For nR = 0 To nSteps
             WSEL = HeadL + nR * S.Text
             Q = 0.0
             ' One subsection lies between each pair of adjacent stations, so this runs one fewer
