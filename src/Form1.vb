@@ -10,9 +10,6 @@ Public Class Form1
         saveFileDialog1.RestoreDirectory = True
 
         Dim nRow, nRow2 As Integer
-        Dim Head As Integer
-        ' The last row that Calculate filled in: none before it, and the same ones after a box changes.
-        Head = Output.RowCount - 1
 
         If saveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim fileStream1 As Stream = saveFileDialog1.OpenFile()
@@ -32,7 +29,7 @@ Public Class Form1
                 sw.WriteLine("Step Size =  " & S.Text)
                 sw.WriteLine("***********************")
                 sw.WriteLine("Elevations and Discharges")
-                For nRow2 = 0 To Head
+                For nRow2 = 0 To Output.RowCount - 1
                     sw.WriteLine(Output.Item(0, nRow2).Value.ToString + "  " + Output.Item(1, nRow2).Value.ToString)
                 Next
                 sw.Close()
